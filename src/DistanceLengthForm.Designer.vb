@@ -74,7 +74,7 @@ Partial Class DistanceLengthForm
         Me.lengthbox2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.lengthbox2.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.lengthbox2.FormattingEnabled = true
-        Me.lengthbox2.Items.AddRange(New Object() {"Fermi", "X Unit", "Micron", "Inch", "Feet", "Yard", "Millimetre", "Centimetre", "Metre", "Kilometre", "Fathom", "Mile", "Astronomical Unit", "Light Year", "Parsec", "¤×º", "ÈÍ¡", "ÇÒ", "àÊé¹", "âÂª¹ì"})
+        Me.lengthbox2.Items.AddRange(New Object() {"Fermi", "X Unit", "Micron", "Inch", "Feet", "Yard", "Millimetre", "Centimetre", "Metre", "Kilometre", "Fathom", "Mile", "Astronomical Unit", "Light Year", "Parsec", "คืบ", "ศอก", "วา", "เส้น", "โยชน์"})
         Me.lengthbox2.Location = New System.Drawing.Point(32, 155)
         Me.lengthbox2.Name = "lengthbox2"
         Me.lengthbox2.Size = New System.Drawing.Size(158, 25)
@@ -119,7 +119,7 @@ Partial Class DistanceLengthForm
         Me.lengthbox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.lengthbox1.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
         Me.lengthbox1.FormattingEnabled = true
-        Me.lengthbox1.Items.AddRange(New Object() {"Fermi", "X Unit", "Micron", "Inch", "Feet", "Yard", "Millimetre", "Centimetre", "Metre", "Kilometre", "Fathom", "Mile", "Astronomical Unit", "Light Year", "Parsec", "¤×º", "ÈÍ¡", "ÇÒ", "àÊé¹", "âÂª¹ì"})
+        Me.lengthbox1.Items.AddRange(New Object() {"Fermi", "X Unit", "Micron", "Inch", "Feet", "Yard", "Millimetre", "Centimetre", "Metre", "Kilometre", "Fathom", "Mile", "Astronomical Unit", "Light Year", "Parsec", "คืบ", "ศอก", "วา", "เส้น", "โยชน์"})
         Me.lengthbox1.Location = New System.Drawing.Point(32, 20)
         Me.lengthbox1.Name = "lengthbox1"
         Me.lengthbox1.Size = New System.Drawing.Size(158, 25)
