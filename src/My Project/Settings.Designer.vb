@@ -76,6 +76,18 @@ Namespace My
                 Me("auto_update") = Value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://downloads.example/measurements_updater.txt")> _
+        Public Property update_url() As String
+            Get
+                Return CType(Me("update_url"), String)
+            End Get
+            Set
+                Me("update_url") = Value
+            End Set
+        End Property
     End Class
 End Namespace
 
