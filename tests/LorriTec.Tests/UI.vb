@@ -52,14 +52,11 @@ Module UI
         Clicker.Click(target)
     End Sub
 
-    Sub PressEnter(box As Control)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).
-            Invoke(box, {New KeyEventArgs(Keys.Enter)})
-    End Sub
-
+    ''' <summary>Types text into the box and presses Enter.</summary>
     Sub Type(box As TextBox, text As String)
         box.Text = text
-        PressEnter(box)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).
+            Invoke(box, {New KeyEventArgs(Keys.Enter)})
     End Sub
 
     ''' <summary>Lets the thread's messages run until done() holds or ten seconds pass.</summary>
