@@ -1,3 +1,6 @@
+Imports System.Globalization
+Imports System.Threading
+
 Public Class CalculatorTests
 
     Private Shared Sub Press(calc As LorriTec.Calculator, keys As String)
@@ -31,6 +34,13 @@ Public Class CalculatorTests
                 Assert.Equal("5 + ", calc.screen.Text)
                 Press(calc, "4=")
                 Assert.Equal("9", calc.screen.Text)
+
+                ' A result shown with a decimal comma goes on whole into the next step.
+                Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
+                Press(calc, "C3/2=")
+                Assert.Equal("1,5", calc.screen.Text)
+                Press(calc, "+1=")
+                Assert.Equal("2,5", calc.screen.Text)
             End Sub)
     End Sub
 

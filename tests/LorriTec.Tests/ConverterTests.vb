@@ -1,3 +1,6 @@
+Imports System.Globalization
+Imports System.Threading
+
 ''' <summary>
 ''' One test a converter page, typed, picked and swapped as a user does; then the rules they share.
 ''' </summary>
@@ -29,6 +32,14 @@ Public Class ConverterTests
                 Assert.Equal("2000", page.voltext2.Text)
                 Click(page.tradebutt)
                 Assert.Equal({"Cubic Centimetre", "Litre", "cc", "l", "2000", "2"}, {page.volbox1.Text, page.volbox2.Text, page.vollab1.Text, page.vollab2.Text, page.voltext1.Text, page.voltext2.Text})
+
+                ' Under a decimal comma, a typed fraction and a shown one are read whole.
+                Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
+                page.voltext1.Text = "2,5"
+                Click(page.calbutt)
+                Assert.Equal("0,0025", page.voltext2.Text)
+                Click(page.tradebutt)
+                Assert.Equal("2,5", page.voltext2.Text)
             End Sub)
     End Sub
 
@@ -88,6 +99,12 @@ Public Class ConverterTests
                 Click(page.tradebutt)
                 Assert.Equal({"Quarter", "Tonne", "qrt", "t"}, {page.massbox1.Text, page.massbox2.Text, page.masslab1.Text, page.masslab2.Text})
                 Assert.Equal(1, CDbl(page.masstext2.Text), 9)
+
+                Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
+                page.masstext1.Text = "1"
+                Click(page.calbutt)
+                Click(page.tradebutt)
+                Assert.Equal(1, CDbl(page.masstext2.Text), 9)
             End Sub)
     End Sub
 
@@ -116,6 +133,12 @@ Public Class ConverterTests
                 Assert.Equal("1.5", page.timetext2.Text)
                 Click(page.tradebutt)
                 Assert.Equal({"Minute", "Second", "min", "sec", "1.5", "90"}, {page.timebox1.Text, page.Timebox2.Text, page.timelab1.Text, page.Timelab2.Text, page.timetext1.Text, page.timetext2.Text})
+
+                Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
+                Click(page.tradebutt)
+                Assert.Equal("1,5", page.timetext2.Text)
+                Click(page.tradebutt)
+                Assert.Equal("90", page.timetext2.Text)
             End Sub)
     End Sub
 
