@@ -252,7 +252,7 @@ Public Class Calculator
             ElseIf mid = "√" Then
                 ' second is the root degree, applied as the power 1/second: 16 √ 2 gives Pow(16,
                 ' 0.5) = 4.
-                screen.Text = Math.Pow(Val(first), Val(1 / second))
+                screen.Text = Math.Pow(Val(first), 1 / Val(second))
             End If
             ' Resetting second and returning to "on" lets a following operator key start the next
             ' step from the result.
