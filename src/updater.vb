@@ -34,12 +34,12 @@ Public Class updater
                 Dim wfile As HttpWebResponse = CType(CType(HttpWebRequest.Create(My.Settings.update_url), HttpWebRequest).GetResponse(), HttpWebResponse)
                 Dim stream As New System.IO.StreamReader(wfile.GetResponseStream)
                 Dim NuVersion As String
-                NuVersion = stream.ReadToEnd()
+                NuVersion = stream.ReadToEnd().Trim()
                 Dim CurVersion = Application.ProductVersion
                 stream.Close()
                 ' Shown on the main window whether or not it is newer.
                 Form1.version.Text = NuVersion
-                If NuVersion > CurVersion Then
+                If New Version(NuVersion) > New Version(CurVersion) Then
                     If MsgBox("The newest version of Measurements is already available. Do you want to update now?", MsgBoxStyle.YesNo + MsgBoxStyle.ApplicationModal, "LorriTec Updater") = vbYes Then
                         System.Diagnostics.Process.Start("http://www.blog.example/p/measurements.html")
                     End If
@@ -57,11 +57,11 @@ Public Class updater
                 Dim wfile As HttpWebResponse = CType(CType(HttpWebRequest.Create(My.Settings.update_url), HttpWebRequest).GetResponse(), HttpWebResponse)
                 Dim stream As New System.IO.StreamReader(wfile.GetResponseStream)
                 Dim NuVersion As String
-                NuVersion = stream.ReadToEnd()
+                NuVersion = stream.ReadToEnd().Trim()
                 Dim CurVersion = Application.ProductVersion
                 stream.Close()
                 Form1.version.Text = NuVersion
-                If NuVersion > CurVersion Then
+                If New Version(NuVersion) > New Version(CurVersion) Then
                     If MsgBox("The newest version of Measurements is already available. Do you want to update now?", MsgBoxStyle.YesNo + MsgBoxStyle.ApplicationModal, "LorriTec Updater") = vbYes Then
                         System.Diagnostics.Process.Start("http://www.blog.example/p/measurements.html")
                     End If

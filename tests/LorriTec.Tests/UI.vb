@@ -68,6 +68,25 @@ Module UI
         Loop
     End Sub
 
+    ''' <summary>
+    ''' Closes each message box with this title as it opens, answering no, and notes its buttons:
+    ''' "No Yes" for a question, "OK" for the others.
+    ''' </summary>
+    Function AnswerBoxes(title As String) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim answered As New HashSet(Of Form)
+        Dim closer As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler closer.Tick,
+            Sub()
+                For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Text = title AndAlso answered.Add(f)).ToList()
+                    seen.Add(String.Join(" ", box.Controls.OfType(Of Button).Select(Function(b) b.Text.Replace("&", "")).OrderBy(Function(t) t)))
+                    box.Close()
+                Next
+            End Sub
+        closer.Start()
+        Return seen
+    End Function
+
     Private Class Clicker
         Inherits Control
 

@@ -32,31 +32,12 @@ Public Class UpdateCheckTests
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Closes each updater message box as it opens, answering no, and notes its buttons:
-    ''' "No Yes" for the update question, "OK" for the others.
-    ''' </summary>
-    Private Shared Function AnswerBoxes() As List(Of String)
-        Dim seen As New List(Of String)
-        Dim answered As New HashSet(Of Form)
-        Dim closer As New Timer With {.Interval = 50}
-        AddHandler closer.Tick,
-            Sub()
-                For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Text = "LorriTec Updater" AndAlso answered.Add(f)).ToList()
-                    seen.Add(String.Join(" ", box.Controls.OfType(Of Button).Select(Function(b) b.Text.Replace("&", "")).OrderBy(Function(t) t)))
-                    box.Close()
-                Next
-            End Sub
-        closer.Start()
-        Return seen
-    End Function
-
     <Fact>
     Sub ManualCheckShowsTheNewVersionAndAsksToUpdate()
         Using server = Serve(ProgramVersion & "1")
             OnOwnThread(
                 Sub()
-                    Dim boxes = AnswerBoxes()
+                    Dim boxes = AnswerBoxes("LorriTec Updater")
                     Dim page = Pages.Credit
                     page.Show()
                     Click(page.checkupdatebutt)
@@ -72,7 +53,7 @@ Public Class UpdateCheckTests
         Using server = Serve(ProgramVersion & "1")
             OnOwnThread(
                 Sub()
-                    Dim boxes = AnswerBoxes()
+                    Dim boxes = AnswerBoxes("LorriTec Updater")
                     Pages.Form1.Show()
                     PumpUntil(Function() boxes.Count > 0)
                     Assert.Equal(ProgramVersion & "1", Pages.Form1.version.Text)
@@ -84,10 +65,11 @@ Public Class UpdateCheckTests
     <Fact>
     Sub SameVersionOnlyTheManualCheckSpeaks()
         Settings.auto_update = "True"
-        Using server = Serve(ProgramVersion)
+        ' Served as a text file often is, with a line break after the version.
+        Using server = Serve(ProgramVersion & vbLf)
             OnOwnThread(
                 Sub()
-                    Dim boxes = AnswerBoxes()
+                    Dim boxes = AnswerBoxes("LorriTec Updater")
                     Pages.Form1.Show()
                     PumpUntil(Function() Not Application.OpenForms.OfType(Of LorriTec.updater).Any())
                     Assert.Equal(ProgramVersion, Pages.Form1.version.Text)
@@ -106,7 +88,7 @@ Public Class UpdateCheckTests
         Serve(Nothing)
         OnOwnThread(
             Sub()
-                Dim boxes = AnswerBoxes()
+                Dim boxes = AnswerBoxes("LorriTec Updater")
                 Pages.Form1.Show()
                 PumpUntil(Function() Not Application.OpenForms.OfType(Of LorriTec.updater).Any())
                 Click(Pages.Credit.checkupdatebutt)
