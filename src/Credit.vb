@@ -10,19 +10,25 @@ Public Class Credit
     ''' </summary>
     Private Sub run_startupcheck_CheckedChanged(sender As Object, e As EventArgs) Handles run_startupcheck.Click
         If run_startupcheck.Checked = "True" Then
-            My.Settings.startup = "True"
             Try
-                ' Writing under LocalMachine needs admin rights; any failure is swallowed, and the
-                ' setting is still saved below.
-                My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).SetValue(Application.ProductName, Application.ExecutablePath)
+                ' Writing under LocalMachine needs admin rights; the setting turns on only once the
+                ' entry is written, else the box is cleared again and the user is told.
+                Using run = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+                    run.SetValue(Application.ProductName, Application.ExecutablePath)
+                End Using
+                My.Settings.startup = "True"
                 'if user checks the box to run at startup
             Catch ex As Exception
+                run_startupcheck.Checked = False
+                MsgBox("Sorry! Measurements could not be set to run at Windows startup. Please try again as an administrator.", MsgBoxStyle.Critical + MsgBoxStyle.ApplicationModal, "LorriTec")
             End Try
         Else
             My.Settings.startup = "False"
             Try
-                ' DeleteValue throws when no entry exists; that is swallowed too.
-                My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).DeleteValue(Application.ProductName) 'if user chooses not to run startup automatically
+                ' DeleteValue throws when no entry exists; that is swallowed.
+                Using run = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+                    run.DeleteValue(Application.ProductName) 'if user chooses not to run startup automatically
+                End Using
             Catch ex As Exception
 
             End Try

@@ -6,12 +6,22 @@ Public Class SettingsPageTests
 
     <Fact>
     Sub RunAtStartupSavesAndWritesTheRunValue()
-        ' Windows always has the Run key; a fresh Mono registry does not, so the host's state is made here.
-        Registry.LocalMachine.CreateSubKey(RunKey).Dispose()
+        ' A fresh Mono registry has no Run key, so writing the entry fails as it does without admin rights.
+        Registry.LocalMachine.DeleteSubKeyTree(RunKey, False)
+        Settings.startup = "False"
         OnOwnThread(
             Sub()
+                Dim boxes = AnswerBoxes("LorriTec")
                 Dim page = Pages.Credit
                 page.Show()
+                Click(page.run_startupcheck)
+                Assert.False(page.run_startupcheck.Checked)
+                Settings.Reload()
+                Assert.Equal("False", Settings.startup)
+                Assert.Equal({"OK"}, boxes)
+
+                ' Windows always has the Run key; here the host's state is made.
+                Registry.LocalMachine.CreateSubKey(RunKey).Dispose()
                 Click(page.run_startupcheck)
                 Assert.True(page.run_startupcheck.Checked)
                 Settings.Reload()
