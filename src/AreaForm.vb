@@ -160,34 +160,34 @@ Public Class AreaForm
     Private Sub tradebutt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tradebutt.Click
         ' All four values are captured before any is written. Setting a combo's Text selects the
         ' matching item, and that runs moreindex and then cal, which rewrites areatext2.
-        Dim arealab1 As String = areabox1.Text
-        Dim arealab2 As String = areabox2.Text
-        Dim areavalue1 As String = areatext1.Text
-        Dim areavalue2 As String = areatext2.Text
+        Dim unit1 As String = areabox1.Text
+        Dim unit2 As String = areabox2.Text
+        Dim value1 As String = areatext1.Text
+        Dim value2 As String = areatext2.Text
 
         ' The texts are swapped before the units. Setting areabox1 then converts once against the
         ' old target, and setting areabox2 converts again with both new units. The final areatext2
         ' is therefore recomputed, not the swapped-in value. If both units are the same, the
         ' selection does not change and the swapped value stays.
-        areatext1.Text = areavalue2
-        areatext2.Text = areavalue1
-        areabox1.Text = arealab2
-        areabox2.Text = arealab1
+        areatext1.Text = value2
+        areatext2.Text = value1
+        areabox1.Text = unit2
+        areabox2.Text = unit1
     End Sub
     ''' <summary>
     ''' Same swap as the Click handler, so the second click of a quick pair, raised as DoubleClick,
     ''' still swaps.
     ''' </summary>
     Private Sub tradebutt_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tradebutt.DoubleClick
-        Dim arealab1 As String = areabox1.Text
-        Dim arealab2 As String = areabox2.Text
-        Dim areavalue1 As String = areatext1.Text
-        Dim areavalue2 As String = areatext2.Text
+        Dim unit1 As String = areabox1.Text
+        Dim unit2 As String = areabox2.Text
+        Dim value1 As String = areatext1.Text
+        Dim value2 As String = areatext2.Text
 
-        areatext1.Text = areavalue2
-        areatext2.Text = areavalue1
-        areabox1.Text = arealab2
-        areabox2.Text = arealab1
+        areatext1.Text = value2
+        areatext2.Text = value1
+        areabox1.Text = unit2
+        areabox2.Text = unit1
     End Sub
 
     Private Sub calbutt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles calbutt.Click

@@ -5,33 +5,33 @@ Public Class DataForm
     ''' text.
     ''' </summary>
     Private Sub tradebutt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tradebutt.Click
-        Dim t1 As String = datbox1.Text
-        Dim t2 As String = datbox2.Text
-        Dim s1 As String = dattext1.Text
-        Dim s2 As String = dattext2.Text
+        Dim unit1 As String = datbox1.Text
+        Dim unit2 As String = datbox2.Text
+        Dim value1 As String = dattext1.Text
+        Dim value2 As String = dattext2.Text
 
-        dattext1.Text = s2
-        dattext2.Text = s1
+        dattext1.Text = value2
+        dattext2.Text = value1
         ' Setting a combo's text selects that item and raises SelectedIndexChanged, which reruns
         ' cal(). The input text is therefore set first, so the result is recomputed from the
         ' swapped value.
-        datbox1.Text = t2
-        datbox2.Text = t1
+        datbox1.Text = unit2
+        datbox2.Text = unit1
     End Sub
 
     ''' <summary>
     ''' The second press of a quick double click arrives here instead of Click, so it swaps again.
     ''' </summary>
     Private Sub tradebutt_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles tradebutt.DoubleClick
-        Dim t1 As String = datbox1.Text
-        Dim t2 As String = datbox2.Text
-        Dim s1 As String = dattext1.Text
-        Dim s2 As String = dattext2.Text
+        Dim unit1 As String = datbox1.Text
+        Dim unit2 As String = datbox2.Text
+        Dim value1 As String = dattext1.Text
+        Dim value2 As String = dattext2.Text
 
-        dattext1.Text = s2
-        dattext2.Text = s1
-        datbox1.Text = t2
-        datbox2.Text = t1
+        dattext1.Text = value2
+        dattext2.Text = value1
+        datbox1.Text = unit2
+        datbox2.Text = unit1
     End Sub
 
     Private Sub tradebutt_MouseHover(ByVal sender As Object, ByVal e As EventArgs) Handles tradebutt.MouseHover

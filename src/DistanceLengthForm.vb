@@ -1,33 +1,33 @@
 Public Class DistanceLengthForm
 
     Private Sub tradebutt_Click(sender As Object, e As EventArgs) Handles tradebutt.Click
-        Dim count1 As String = lengthbox1.Text
-        Dim count2 As String = lengthbox2.Text
-        Dim counttext1 As String = lengthtext1.Text
-        Dim counttext2 As String = lengthtext2.Text
+        Dim unit1 As String = lengthbox1.Text
+        Dim unit2 As String = lengthbox2.Text
+        Dim value1 As String = lengthtext1.Text
+        Dim value2 As String = lengthtext2.Text
 
         ' The values are swapped before the units because setting each box's text selects that
         ' item. That raises SelectedIndexChanged and recomputes lengthtext2 from the new
         ' lengthtext1.
-        lengthtext1.Text = counttext2
-        lengthtext2.Text = counttext1
-        lengthbox1.Text = count2
-        lengthbox2.Text = count1
+        lengthtext1.Text = value2
+        lengthtext2.Text = value1
+        lengthbox1.Text = unit2
+        lengthbox2.Text = unit1
     End Sub
     ''' <summary>
     ''' The second click of a double-click raises DoubleClick rather than Click, so this repeats the
     ''' swap and two quick clicks restore the original order.
     ''' </summary>
     Private Sub tradebutt_DoubleClick(sender As Object, e As EventArgs) Handles tradebutt.DoubleClick
-        Dim count1 As String = lengthbox1.Text
-        Dim count2 As String = lengthbox2.Text
-        Dim counttext1 As String = lengthtext1.Text
-        Dim counttext2 As String = lengthtext2.Text
+        Dim unit1 As String = lengthbox1.Text
+        Dim unit2 As String = lengthbox2.Text
+        Dim value1 As String = lengthtext1.Text
+        Dim value2 As String = lengthtext2.Text
 
-        lengthtext1.Text = counttext2
-        lengthtext2.Text = counttext1
-        lengthbox1.Text = count2
-        lengthbox2.Text = count1
+        lengthtext1.Text = value2
+        lengthtext2.Text = value1
+        lengthbox1.Text = unit2
+        lengthbox2.Text = unit1
     End Sub
     ''' <summary>
     ''' Hovering shows the highlighted icon, and MouseLeave restores the normal one.

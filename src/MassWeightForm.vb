@@ -106,31 +106,31 @@ Public Class MassWeightForm
     Private Sub tradebutt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tradebutt.Click
         ' All four values are copied before any assignment, because setting a box's Text raises
         ' SelectedIndexChanged, which recalculates and overwrites masstext2.
-        Dim temp1 As String = massbox1.Text
-        Dim temp2 As String = massbox2.Text
-        Dim temp3 As String = masstext1.Text
-        Dim temp4 As String = masstext2.Text
+        Dim unit1 As String = massbox1.Text
+        Dim unit2 As String = massbox2.Text
+        Dim value1 As String = masstext1.Text
+        Dim value2 As String = masstext2.Text
 
         ' Texts are set before units, so the recalculations fired by the unit changes run on the
         ' swapped input and leave masstext2 consistent with the new units.
-        masstext1.Text = temp4
-        masstext2.Text = temp3
-        massbox1.Text = temp2
-        massbox2.Text = temp1
+        masstext1.Text = value2
+        masstext2.Text = value1
+        massbox1.Text = unit2
+        massbox2.Text = unit1
 
     End Sub
 
     Private Sub tradebutt_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tradebutt.DoubleClick
         ' Same swap as the Click handler.
-        Dim temp1 As String = massbox1.Text
-        Dim temp2 As String = massbox2.Text
-        Dim temp3 As String = masstext1.Text
-        Dim temp4 As String = masstext2.Text
+        Dim unit1 As String = massbox1.Text
+        Dim unit2 As String = massbox2.Text
+        Dim value1 As String = masstext1.Text
+        Dim value2 As String = masstext2.Text
 
-        masstext1.Text = temp4
-        masstext2.Text = temp3
-        massbox1.Text = temp2
-        massbox2.Text = temp1
+        masstext1.Text = value2
+        masstext2.Text = value1
+        massbox1.Text = unit2
+        massbox2.Text = unit1
     End Sub
 
     Private Sub tradebutt_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tradebutt.MouseHover

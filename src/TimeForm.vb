@@ -335,34 +335,34 @@ Public Class TimeForm
     ''' that the unit events recalculate from the swapped input.
     ''' </summary>
     Private Sub tradebutt_Click(sender As Object, e As EventArgs) Handles tradebutt.Click
-        Dim c1 As String = timebox1.Text
-        Dim c2 As String = Timebox2.Text
-        Dim cc1 As String = timetext1.Text
-        Dim cc2 As String = timetext2.Text
+        Dim unit1 As String = timebox1.Text
+        Dim unit2 As String = Timebox2.Text
+        Dim value1 As String = timetext1.Text
+        Dim value2 As String = timetext2.Text
         ' The input becomes the old result text, so the new result is computed from a value that
         ' may already be rounded.
-        timetext1.Text = cc2
-        timetext2.Text = cc1
-        ' When c1 and c2 differ, this fires cal with both combos set to c2, which copies timetext1
-        ' into timetext2. Setting Timebox2 next fires cal again and gives the final result, so the
-        ' value written to timetext2 above is overwritten. When the units are equal, no event
-        ' fires and the plain text swap stands.
-        timebox1.Text = c2
-        Timebox2.Text = c1
+        timetext1.Text = value2
+        timetext2.Text = value1
+        ' When unit1 and unit2 differ, this fires cal with both combos set to unit2, which copies
+        ' timetext1 into timetext2. Setting Timebox2 next fires cal again and gives the final
+        ' result, so the value written to timetext2 above is overwritten. When the units are equal,
+        ' no event fires and the plain text swap stands.
+        timebox1.Text = unit2
+        Timebox2.Text = unit1
     End Sub
 
     ''' <summary>
     ''' Same steps as tradebutt_Click; keep the two handlers identical.
     ''' </summary>
     Private Sub tradebutt_DoubleClick(sender As Object, e As EventArgs) Handles tradebutt.DoubleClick
-        Dim c1 As String = timebox1.Text
-        Dim c2 As String = Timebox2.Text
-        Dim cc1 As String = timetext1.Text
-        Dim cc2 As String = timetext2.Text
-        timetext1.Text = cc2
-        timetext2.Text = cc1
-        timebox1.Text = c2
-        Timebox2.Text = c1
+        Dim unit1 As String = timebox1.Text
+        Dim unit2 As String = Timebox2.Text
+        Dim value1 As String = timetext1.Text
+        Dim value2 As String = timetext2.Text
+        timetext1.Text = value2
+        timetext2.Text = value1
+        timebox1.Text = unit2
+        Timebox2.Text = unit1
     End Sub
 
     ''' <summary>
