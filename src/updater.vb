@@ -31,7 +31,7 @@ Public Class updater
         'Check for updates (works through checking the .txt document).
         If My.Computer.Network.IsAvailable Then
             Try
-                Dim wfile As HttpWebResponse = CType(CType(HttpWebRequest.Create(My.Settings.update_url), HttpWebRequest).GetResponse(), HttpWebResponse)
+                Dim wfile As HttpWebResponse = CType(HttpWebRequest.Create(My.Settings.update_url).GetResponse(), HttpWebResponse)
                 Dim stream As New System.IO.StreamReader(wfile.GetResponseStream)
                 Dim NuVersion As String
                 NuVersion = stream.ReadToEnd().Trim()
@@ -54,7 +54,7 @@ Public Class updater
     Sub CheckForUpdates2()
         If My.Computer.Network.IsAvailable Then
             Try
-                Dim wfile As HttpWebResponse = CType(CType(HttpWebRequest.Create(My.Settings.update_url), HttpWebRequest).GetResponse(), HttpWebResponse)
+                Dim wfile As HttpWebResponse = CType(HttpWebRequest.Create(My.Settings.update_url).GetResponse(), HttpWebResponse)
                 Dim stream As New System.IO.StreamReader(wfile.GetResponseStream)
                 Dim NuVersion As String
                 NuVersion = stream.ReadToEnd().Trim()
