@@ -10,7 +10,7 @@ Public Class AreaForm
         ' and both designer Items lists must use identical strings. If nothing matches, areatext2
         ' is left unchanged.
         If areabox2.Text = "Acre" Then
-            ' Val reads only the leading numeric part with a period as the decimal point, so
+            ' Val reads only the leading numeric part with a period or the user's decimal mark, so
             ' "12abc" gives 12 and empty or non-numeric text gives 0. The Double result is turned
             ' into text implicitly.
             areatext2.Text = Val(areatext1.Text) * count / 4046.8564224

@@ -51,8 +51,8 @@ Public Class DataForm
         ' Units are matched on the exact item text, so renaming a combo item silently skips its
         ' branch.
         If datbox2.Text = "Exabyte" Then
-            ' Val reads only the leading number with a period as decimal mark, so "12abc" counts
-            ' as 12 and empty or non-numeric text gives 0.
+            ' Val reads only the leading number with a period or the user's decimal mark, so
+            ' "12abc" counts as 12 and empty or non-numeric text gives 0.
             dattext2.Text = Val(dattext1.Text) * count / 1152921504606847000
         ElseIf datbox2.Text = "Petabyte" Then
             dattext2.Text = Val(dattext1.Text) * count / 1125899906842624

@@ -46,7 +46,7 @@ Public Class DistanceLengthForm
     ''' </summary>
     Public Sub lengthprocess(ByVal count As Double)
         If lengthbox2.Text = "Fermi" Then
-            ' Val reads only the leading number and takes a period as the decimal point, so
+            ' Val reads only the leading number and takes a period or the user's decimal mark, so
             ' "2.5km" gives 2.5, and empty or non-numeric text gives 0.
             lengthtext2.Text = Val(lengthtext1.Text) * count / 1.0E-15
         ElseIf lengthbox2.Text = "X Unit" Then

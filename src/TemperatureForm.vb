@@ -49,7 +49,7 @@ Public Class TemperatureForm
         Try
             If tempbox1.Text = "degree Celsius" Then
                 If tempbox2.Text = "degree Celsius" Then
-                    ' Val reads only the leading number and accepts only '.' as the decimal point,
+                    ' Val reads only the leading number and accepts '.' or the user's decimal mark,
                     ' so "12abc" gives 12 and an empty or non-numeric entry gives 0.
                     temptext2.Text = Val(temptext1.Text)
                 ElseIf tempbox2.Text = "degree Fahrenheit" Then
