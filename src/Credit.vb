@@ -8,7 +8,7 @@ Public Class Credit
     ''' Handles Click, not CheckedChanged, so only user clicks run this; setting Checked from code
     ''' leaves the setting and registry untouched.
     ''' </summary>
-    Private Sub run_startupcheck_CheckedChanged(sender As Object, e As EventArgs) Handles run_startupcheck.Click
+    Private Sub run_startupcheck_Click(sender As Object, e As EventArgs) Handles run_startupcheck.Click
         If run_startupcheck.Checked = "True" Then
             Try
                 ' Writing under LocalMachine needs admin rights; the setting turns on only once the
@@ -36,7 +36,7 @@ Public Class Credit
         My.Settings.Save()
     End Sub
 
-    Private Sub updatecheck_CheckedChanged(sender As Object, e As EventArgs) Handles updatecheck.Click
+    Private Sub updatecheck_Click(sender As Object, e As EventArgs) Handles updatecheck.Click
         If updatecheck.Checked = "True" Then
             My.Settings.auto_update = "True"
         Else
