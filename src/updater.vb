@@ -16,10 +16,10 @@ Public Class updater
         delayer1.Stop()
         ' Any other trigger text runs no check and leaves the form open.
         If trigger.Text = "auto" Then
-            CheckForUpdates1()
+            CheckForUpdatesAuto()
             Close()
         ElseIf trigger.Text = "forced" Then
-            CheckForUpdates2()
+            CheckForUpdatesForced()
             Close()
         End If
     End Sub
@@ -27,7 +27,7 @@ Public Class updater
     ''' <summary>
     ''' Silent mode: speaks only when the fetched version is greater; offline or errors end quietly.
     ''' </summary>
-    Sub CheckForUpdates1()
+    Sub CheckForUpdatesAuto()
         'Check for updates (works through checking the .txt document).
         If My.Computer.Network.IsAvailable Then
             Try
@@ -51,7 +51,7 @@ Public Class updater
     ''' <summary>
     ''' Manual mode: also reports up to date or offline, but failed requests still end silently.
     ''' </summary>
-    Sub CheckForUpdates2()
+    Sub CheckForUpdatesForced()
         If My.Computer.Network.IsAvailable Then
             Try
                 Dim wfile As HttpWebResponse = CType(HttpWebRequest.Create(My.Settings.update_url).GetResponse(), HttpWebResponse)
